@@ -18,7 +18,7 @@ Public Class Updater
                 Dim targetFileName As String = downloadInfo(1) ' Ziel-Datei
 
                 ' Downloadpfad erstellen
-                Dim downloadPath As String = System.IO.Path.Combine(Application.StartupPath() + ".\Data\", targetFileName)
+                Dim downloadPath As String = System.IO.Path.Combine(Application.StartupPath(), "Data", targetFileName)
                 ' Datei herunterladen
                 Try
                     webClient.DownloadFile(downloadUrl, downloadPath)
@@ -31,7 +31,7 @@ Public Class Updater
 
     Private PWO As Double
     Private AppFolder As String
-    Private updateUrl As String = "https://raw.githubusercontent.com/example-org/biosview/main/update.bin"
+    Private updateUrl As String = My.Settings.UpdateServer & "update.bin"
     Private downloadInfoList As New List(Of String())
     Private Sub Updater_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -58,7 +58,7 @@ Public Class Updater
         Try
             Network_Client.Stop()
             TBD.Text += vbCrLf + My.Computer.Clock.LocalTime + " : Server-Ping"
-            My.Computer.Network.Ping("raw.githubusercontent.com")
+            My.Computer.Network.Ping(New Uri(My.Settings.UpdateServer).Host)
             LabelUpdateSearch.Text = "Verbindung zum Update-Server ..."
             Button_Next.Enabled = False
             Update_Client.Start()
@@ -74,8 +74,8 @@ Public Class Updater
         Try
             Update_Client.Stop()
             ' Liste der Dateien mit ihren Download-URLs und Ziel-Dateinamen
-            downloadInfoList.Add(New String() {"https://raw.githubusercontent.com/example-org/biosview/main/BiosView.exe.config", "BiosView.exe.config"})
-            downloadInfoList.Add(New String() {"https://raw.githubusercontent.com/example-org/biosview/main/biosview.ico", "favicon.ico"})
+            downloadInfoList.Add(New String() {My.Settings.UpdateServer & "BiosView.exe.config", "BiosView.exe.config"})
+            downloadInfoList.Add(New String() {My.Settings.UpdateServer & "biosview.ico", "favicon.ico"})
 
 
             ' Download-Info hinzufügen

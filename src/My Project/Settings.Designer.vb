@@ -14,6 +14,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        'Basisadresse des Update-Servers; update.bin, BiosView.exe.config und biosview.ico liegen dort.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://raw.githubusercontent.com/example-org/biosview/main/")>
+        Public ReadOnly Property UpdateServer() As String
+            Get
+                Return CType(Me("UpdateServer"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
