@@ -11,9 +11,10 @@ Public Class MainWindowTests
     ''' </summary>
     Private Shared Function ShowMainWindow(ParamArray dmiFiles As String()) As Form1
         Dim dmi As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        If dmiFiles.Length > 0 Then Directory.CreateDirectory(dmi)
         For Each entry As String In dmiFiles
-            Directory.CreateDirectory(dmi)
-            File.WriteAllText(Path.Combine(dmi, entry.Split("="c)(0)), entry.Split("="c)(1) & vbLf)
+            Dim parts As String() = entry.Split("="c)
+            File.WriteAllText(Path.Combine(dmi, parts(0)), parts(1) & vbLf)
         Next
         Environment.SetEnvironmentVariable("BIOSVIEW_DMI_DIR", dmi)
         Dim main As Form1 = BiosView.My.MyProject.Forms.Form1
