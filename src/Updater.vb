@@ -58,7 +58,7 @@ Public Class Updater
         Try
             Network_Client.Stop()
             TBD.Text += vbCrLf + My.Computer.Clock.LocalTime + " : Server-Ping"
-            My.Computer.Network.Ping(New Uri(My.Settings.UpdateServer).Host)
+            If Not My.Computer.Network.Ping(New Uri(My.Settings.UpdateServer).Host) Then Throw New NetworkInformation.PingException("Server-Ping")
             LabelUpdateSearch.Text = "Verbindung zum Update-Server ..."
             Button_Next.Enabled = False
             Update_Client.Start()
@@ -86,14 +86,16 @@ Public Class Updater
 
             ' Fortschrittsbalken aktualisieren
             PB1.Value = 50
-            Dim webClient As New WebClient()
-            Dim content As String = webClient.DownloadString(updateUrl)
+            Dim content As String
+            Using webClient As New WebClient()
+                content = webClient.DownloadString(updateUrl)
+            End Using
             Dim newVersion As String = content
             ' Aktuelle Version der Anwendung
             Dim CurrentVersion As Version = My.Application.Info.Version
             ' Vergleichen Sie die Versionen
             Dim updateVersion As New Version(newVersion)
-            If newVersion.Trim = CurrentVersion.ToString.Trim Then
+            If updateVersion <= CurrentVersion Then
                 LabelUpdateSearch.Text = "Aktuell: " + CurrentVersion.ToString()
                 LabelStatus.Text = "Status: OK"
                 Button_Next.Enabled = True
