@@ -105,16 +105,16 @@ Public Class New_UI
                 ' header labels, so the last board wins. With no board returned, the headers keep
                 ' "//".
                 For Each baseBoardObj As ManagementObject In baseBoardCollection
-                    Dim manufacturerr As String = ""
+                    Dim boardManufacturer As String = ""
                     Dim product As String = ""
                     Dim boardVersion As String = ""
-                    Dim serialNumber1 As String = ""
+                    Dim boardSerialNumber As String = ""
                     Dim sku As String = ""
 
                     If baseBoardObj("Manufacturer") IsNot Nothing Then
-                        manufacturerr = baseBoardObj("Manufacturer").ToString()
+                        boardManufacturer = baseBoardObj("Manufacturer").ToString()
                     Else
-                        manufacturerr = "-"
+                        boardManufacturer = "-"
                     End If
 
                     If baseBoardObj("Product") IsNot Nothing Then
@@ -130,9 +130,9 @@ Public Class New_UI
                     End If
 
                     If baseBoardObj("SerialNumber") IsNot Nothing Then
-                        serialNumber1 = baseBoardObj("SerialNumber").ToString()
+                        boardSerialNumber = baseBoardObj("SerialNumber").ToString()
                     Else
-                        serialNumber1 = "-"
+                        boardSerialNumber = "-"
                     End If
 
                     If baseBoardObj("SKU") IsNot Nothing Then
@@ -141,7 +141,7 @@ Public Class New_UI
                         sku = "-"
                     End If
 
-                    Bios_OEM.Text = manufacturerr
+                    Bios_OEM.Text = boardManufacturer
                     Bios_Board_Model.Text = product
                     ' This line shows SMBIOSBIOSVersion from the current BIOS instance, not the
                     ' board's own Version.

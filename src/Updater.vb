@@ -86,11 +86,10 @@ Public Class Updater
 
             ' Fortschrittsbalken aktualisieren
             PB1.Value = 50
-            Dim content As String
+            Dim newVersion As String
             Using webClient As New WebClient()
-                content = webClient.DownloadString(updateUrl)
+                newVersion = webClient.DownloadString(updateUrl)
             End Using
-            Dim newVersion As String = content
             ' Aktuelle Version der Anwendung
             Dim CurrentVersion As Version = My.Application.Info.Version
             ' Vergleichen Sie die Versionen
@@ -103,7 +102,7 @@ Public Class Updater
                 PB1.Value = 100
             Else
                 ' Benutzern mitteilen, dass ein Update verfügbar ist
-                LabelUpdateSearch.Text = "Update-verfügbar:" + vbCrLf + "v" + newVersion.ToString().Trim()
+                LabelUpdateSearch.Text = "Update-verfügbar:" + vbCrLf + "v" + newVersion.Trim()
                 LabelStatus.Text = "Status: OK"
                 Button_Next.Text = "Aktualisieren"
                 Me.Cursor = Cursors.Default
